@@ -1,0 +1,43 @@
+using System;
+using System.Runtime.CompilerServices;
+
+namespace Interop.Handles
+{
+    /// <summary>
+    /// Being a struct, every assignment copies it, so a setter called on a copy leaves the original
+    /// unchanged.
+    /// </summary>
+    internal struct HandleHolder
+    {
+        /// <summary>
+        /// Stays IntPtr.Zero until SetHandle is called.
+        /// </summary>
+        private IntPtr handle;
+
+        private PvZ4rKD1fEkboP4pJd.StateRecord stateValue;
+
+        [MethodImpl(MethodImplOptions.NoInlining)]
+        public IntPtr GetHandle()
+        {
+            return handle;
+        }
+
+        [MethodImpl(MethodImplOptions.NoInlining)]
+        public void SetHandle(IntPtr o)
+        {
+            handle = o;
+        }
+
+        [MethodImpl(MethodImplOptions.NoInlining)]
+        public PvZ4rKD1fEkboP4pJd.StateRecord GetStateValue()
+        {
+            return stateValue;
+        }
+
+        [MethodImpl(MethodImplOptions.NoInlining)]
+        public void SetStateValue(PvZ4rKD1fEkboP4pJd.StateRecord o)
+        {
+            stateValue = o;
+        }
+    }
+}
