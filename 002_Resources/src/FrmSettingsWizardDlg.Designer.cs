@@ -431,4 +431,64 @@ public partial class FrmSettingsWizardDlg : System.Windows.Forms.Form {
 		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 		set { this._lblAudioBitRates_3GPP = value; }
 	}
+
+	private Label _lblFrameRateValue_VCDNTSC;
+	private Label _lblVideoCompressorName_VCDNTSC;
+	private Label _lblVideoCompressor_VCDNTSC;
+	private Label _lblVideoHeader_VCDNTSC;
+	private Label _lblHeader_VCDNTSC;
+	private GroupBox _GroupBox2;
+	private ComboBox _cboAudioBitrate_MPEG1;
+	private Label _lblDimensionHdr_Mpeg1Custom;
+	private Label _Label3;
+	private TableLayoutPanel _tbpnlSettingInfo;
+	private GroupBox _gbxVideoProperties;
+	private Panel _pnlTopHdr_Ogg;
+	private Panel _pnlTopHdr_MpegVcd;
+	private Panel _pnlTopHdr_Mp3;
+	private Panel _pnlTopHdr_M4a;
+	private Panel _pnlTopHdr_Wav;
+	private Panel _pnlTopHdr_Mpeg1Custom;
+	private Panel _pnlTopHdr_AVI;
+	private Panel _pnlAMRSettings;
+	private Label _lblCompressors_AMR;
+	private Label _lblBitrateUnitAMR;
+	private Label _lblFrequency_AMR;
+	private Label _lblFreqUnitAMR;
+	private Label _lblChannels_AMR;
+	private Label _lblBitRates_AMR;
+	private Label _lblMono_AMR;
+	private Label _lblHeader_AMR;
+	private Panel _pnlTopHdr_Amr;
+	private GroupBox _gbxTopSeparator_AMR;
+	private GroupBox _gbxCompSettings_AMR;
+	private Panel _pnlWMFSettings;
+	private Label _lblVideoProfile;
+	private Label _lblHeader_WMF;
+	private Panel _pnlTopHdrWMF;
+	private GroupBox _gbxTopSeparator_WMF;
+	private Panel _pnl3GPPSettings;
+	private Panel _pnlTopHdr_3gp;
+	private GroupBox _gbxTopSeparator_3gp;
+	private Label _lblHeader_3GPP;
+	private GroupBox _gbxCompressorSettings_3GPP;
+	private Label _lblVFrameRateUnit3Gpp;
+	private ComboBox _cboAudioBitRates_3GPP;
+	private RadioButton _rbtnMono_3GPP;
+	private ComboBox _cboVideoBitRates_3GPP;
+	private RadioButton _rbtnStereo_3GPP;
+	private ComboBox _cboFrameRate_3GPP;
+	private ComboBox _cboFrequency_3GPP;
+	private Label _lblAudio_3GPP;
+	private GroupBox _gbxAudioLine_3GPP;
+	private ComboBox _cboAudioCompressors_3GPP;
+	private ComboBox _cboVideoCompressors_3GPP;
+	private GroupBox _gbxVideoLine_3GPP;
+	private Label _lblFrequency_3GPP;
+	private Label _lblAudioCompressors_3GPP;
+	private Label _lblBitRateUnit3Gpp;
+	private Label _lblVBitRateUnit3Gpp;
+	private Label _lblAFrequencyUnit3Gpp;
+	private Label _lblChannel_3GPP;
+	private Label _lblAudioBitRates_3GPP;
 }

@@ -861,4 +861,63 @@ public partial class FrmSettingsWizardDlg : System.Windows.Forms.Form
 				}
 			}
 		}
+
+		private System.Windows.Forms.Label _lblChannelValue_MP4SONYPSP;
+		private System.Windows.Forms.Label _lblAudioBitRateValue_MP4SONYPSP;
+		private System.Windows.Forms.Label _lblFrequencyValue_MP4SONYPSP;
+		private System.Windows.Forms.Label _lblFrameRate_MP4SONYPSP;
+		private System.Windows.Forms.Label _lblAudioCompressorsValue_MP4SONYPSP;
+		private System.Windows.Forms.Label _lblVideoBitrateValue_MP4SONYPSP;
+		private System.Windows.Forms.Label _lblFrameRateValue_MP4SONYPSP;
+		private System.Windows.Forms.Label _lblVideoCompressorValue_MP4SONYPSP;
+		private System.Windows.Forms.Label _lblVideoCompressor_MP4SONYPSP;
+		private System.Windows.Forms.Label _lblVideo_MP4SONYPSP;
+		private System.Windows.Forms.Panel _pnlMPEG4IPODSettings;
+		private System.Windows.Forms.GroupBox _gbxCompressorSettings_MP4IPOD;
+		private System.Windows.Forms.ComboBox _cboVideoDimensionsiPOD;
+		private System.Windows.Forms.Label _lblAudio_MP4IPOD;
+		private System.Windows.Forms.GroupBox _gbxAudioLine_MP4IPOD;
+		private System.Windows.Forms.GroupBox _gbxVideoLine_MP4IPOD;
+		private System.Windows.Forms.Label _lblFrequency_MP4IPOD;
+		private System.Windows.Forms.Label _lblAudioCompressors_MP4IPOD;
+		private System.Windows.Forms.Label _lblChannel_MP4IPOD;
+		private System.Windows.Forms.Label _lblAudioBitRate_MP4IPOD;
+		private System.Windows.Forms.Label _lblAspectRatio_MP4IPOD;
+		private System.Windows.Forms.Label _lblDimension_MP4IPOD;
+		private System.Windows.Forms.Label _lblVideoBitRate_MP4IPOD;
+		private System.Windows.Forms.Label _lblChannelValue_MP4IPOD;
+		private System.Windows.Forms.Label _lblAudioBitRateValue_MP4IPOD;
+		private System.Windows.Forms.Label _lblFrequencyValue_MP4IPOD;
+		private System.Windows.Forms.Label _lblFrameRate_MP4IPOD;
+		private System.Windows.Forms.Label _lblAudioCompressorValue_MP4IPOD;
+		private System.Windows.Forms.Label _lblAspectRationValue_MP4IPOD;
+		private System.Windows.Forms.Label _lblDimensionValue_MP4IPOD;
+		private System.Windows.Forms.Label _lblBitRateValue_MP4IPOD;
+		private System.Windows.Forms.Label _lblFrameRateValue_MP4IPOD;
+		private System.Windows.Forms.Label _lblVideoCompressorValue_MP4IPOD;
+		private System.Windows.Forms.Label _lblVideoCompressors_MP4IPOD;
+		private System.Windows.Forms.Label _lblVideo_MP4IPOD;
+		private System.Windows.Forms.Label _lblHeader_IPOD;
+		private System.Windows.Forms.Panel _pnlTopHdr_Mpeg4Ipod;
+		private System.Windows.Forms.GroupBox _gbxTopSeparator_Mpeg4Ipod;
+		private System.Windows.Forms.Panel _pnlMOVSettings;
+		private System.Windows.Forms.Panel _pnlTopHdr_Mov;
+		private System.Windows.Forms.GroupBox _GroupBox4;
+		private System.Windows.Forms.Label _lblHeader_MOV;
+		private System.Windows.Forms.GroupBox _gbxCompressorSettings_MOV;
+		private System.Windows.Forms.Label _lblAQTBitRateUnit;
+		private System.Windows.Forms.RadioButton _rbtnStereo_MOV;
+		private System.Windows.Forms.RadioButton _rbtnMono_MOV;
+		private System.Windows.Forms.Label _lblAQTFreqUnit;
+		private System.Windows.Forms.ComboBox _cboFrameRates_MOV;
+		private System.Windows.Forms.ComboBox _cboFrequency_MOV;
+		private System.Windows.Forms.Label _lblVQTFrameRateUnit;
+		private System.Windows.Forms.Label _lblFrameRates_MOV;
+		private System.Windows.Forms.Label _lblAudio_MOV;
+		private System.Windows.Forms.Label _lblVQTBitRateUnit;
+		private System.Windows.Forms.GroupBox _gbxAudioLine_MOV;
+		private System.Windows.Forms.ComboBox _cboAudioCompressors_MOV;
+		private System.Windows.Forms.ComboBox _cboVideoBitRate_MOV;
+		private System.Windows.Forms.ComboBox _cboAudioBitRates_MOV;
+		private System.Windows.Forms.ComboBox _cboVideoCompressors_MOV;
 }

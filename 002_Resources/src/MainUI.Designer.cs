@@ -892,4 +892,43 @@ public partial class MainUI : Form
 			_stsStrip_LblFilesSourcePathName = value;
 		}
 	}
+
+	private UIControls.ToolStripMenuItemEx _mnuSubItemOpenDestination;
+	private UIControls.ToolStripMenuItemEx _mnuSubItemCopyConverted;
+	private ToolStripSeparator _mnuSubItemSepratorACopyConverted;
+	private UIControls.ToolStripMenuItemEx _mnuSubItemSaveSession;
+	private UIControls.ToolStripMenuItemEx _mnuSubItemLoadSession;
+	private UIControls.ToolStripMenuItemEx _mnuSubItemClearSession;
+	private ToolStripSeparator _mnuSubItemSepratorACloseSession;
+	private UIControls.ToolStripMenuItemEx _mnuSubItemExit;
+	private ToolStripMenuItem _mnuItemEdit;
+	private UIControls.ToolStripMenuItemEx _mnuSubItemSelectAll;
+	private UIControls.ToolStripMenuItemEx _mnuSubItemUnselectAll;
+	private UIControls.ToolStripMenuItemEx _mnuSubItemRemove;
+	private UIControls.ToolStripMenuItemEx _mnuSubItemRemoveAll;
+	private ToolStripMenuItem _mnuItemTools;
+	private UIControls.ToolStripMenuItemEx _mnuSubItemVideoEffects;
+	private UIControls.ToolStripMenuItemEx _mnuSubItemSplitFile;
+	private ToolStripSeparator _mnuSubItemSepratorAExtract;
+	private UIControls.ToolStripMenuItemEx _mnuSubItemExportToPSP;
+	private ToolStripSeparator _mnuSubItemSepratorAExportTo;
+	private UIControls.ToolStripMenuItemEx _mnuSubItemSettingsTool;
+	private ToolStripButton _tstripbtnAddFile;
+	private ToolStripButton _tstripbtnSearchMedia;
+	private ToolStripSeparator _tstripSepratorASearch;
+	private ToolStripButton _tstripbtnStopConversion;
+	private ToolStripSeparator _tstripSepratorAConvert;
+	private ToolStripButton _tstripbtnRemove;
+	private ToolStripSeparator _tstripSepratorARemove;
+	private ToolStripButton _tstripbtnEffects;
+	private ToolStripButton _tstripbtnSplit;
+	private ToolStripButton _tstripbtnRip;
+	private ToolStripSeparator _tstripSepratorARip;
+	private ToolStripButton _tstripbtnSettings;
+	private ToolStripSeparator _tstripSepratorASettings;
+	private ToolStripButton _tstripbtnHelp;
+	private ToolStrip _tstripConversionTools;
+	private StatusStrip _stsStripFileInfo;
+	private ToolStripStatusLabel _stsStrip_LblSourcePath;
+	private ToolStripStatusLabel _stsStrip_LblFilesSourcePathName;
 }

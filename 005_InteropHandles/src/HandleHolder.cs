@@ -14,7 +14,7 @@ namespace Interop.Handles
         /// </summary>
         private IntPtr handle;
 
-        private PvZ4rKD1fEkboP4pJd.StateRecord stateValue;
+        private DSMediaPlayerCore.PlayerState stateValue;
 
         [MethodImpl(MethodImplOptions.NoInlining)]
         public IntPtr GetHandle()
@@ -29,13 +29,13 @@ namespace Interop.Handles
         }
 
         [MethodImpl(MethodImplOptions.NoInlining)]
-        public PvZ4rKD1fEkboP4pJd.StateRecord GetStateValue()
+        public DSMediaPlayerCore.PlayerState GetStateValue()
         {
             return stateValue;
         }
 
         [MethodImpl(MethodImplOptions.NoInlining)]
-        public void SetStateValue(PvZ4rKD1fEkboP4pJd.StateRecord o)
+        public void SetStateValue(DSMediaPlayerCore.PlayerState o)
         {
             stateValue = o;
         }

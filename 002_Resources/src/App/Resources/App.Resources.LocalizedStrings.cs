@@ -34,7 +34,7 @@ namespace App.Resources
         internal static string ResourceText03() { return StringDecoder.GetString(KeyTable.BlobTable.ReadString(0x38172), resourceCulture); }
 
         [MethodImpl(MethodImplOptions.NoInlining), SpecialName]
-        internal static string ResourceText04() { return StringDecoder.GetString(KeyTable.BlobTable.ReadString(0x3819A), resourceCulture); }
+        internal static string ResourceText042() { return StringDecoder.GetString(KeyTable.BlobTable.ReadString(0x3819A), resourceCulture); }
 
         [MethodImpl(MethodImplOptions.NoInlining), SpecialName]
         internal static string ResourceText05() { return StringDecoder.GetString(KeyTable.BlobTable.ReadString(0x381EC), resourceCulture); }
@@ -266,6 +266,6 @@ namespace App.Resources
         /// must use an offset that does not overlap any entry listed above.
         /// </summary>
         [MethodImpl(MethodImplOptions.NoInlining), SpecialName]
-        internal static string ResourceText71() { return StringDecoder.GetString(KeyTable.BlobTable.ReadString(0x3910E), resourceCulture); }
+        internal static string ResourceText712() { return StringDecoder.GetString(KeyTable.BlobTable.ReadString(0x3910E), resourceCulture); }
     }
 }

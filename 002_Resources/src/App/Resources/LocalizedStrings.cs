@@ -2,6 +2,8 @@ namespace App.Resources {
 
     internal partial class LocalizedStrings {
 
+        internal static System.Globalization.CultureInfo resourceCulture;
+
         /// <summary>
         /// Every accessor here follows one pattern. It fetches a key from KeyTable.BlobTable by a
         /// fixed number, then passes that key and resourceCulture to StringDecoder.GetString.
