@@ -44,10 +44,10 @@ internal sealed class MediaEncoder
 			string mode = Array.IndexOf(ConversionSettings.AmrNbBitRates, s.AudioBitRate).ToString(CultureInfo.InvariantCulture);
 			if (!Run("ffmpeg", Input(source, s) + "-vn -ac 1 -ar 8000 " + Quote(wav)))
 				return false;
-			if (s.VideoCodec == null)
-				return Run("sox", Quote(wav) + " -t amr-nb -r 8000 -c 1 -C " + mode + " " + Quote(target));
-			return Run("sox", Quote(wav) + " -t amr-nb -r 8000 -c 1 -C " + mode + " " + Quote(amr))
-				&& Run("ffmpeg", Input(source, s) + "-i " + Quote(amr) + " -map 0:v -map 1:a " + Video(s) + "-c:a copy " + Quote(target));
+			if (!Run("sox", Quote(wav) + " -t amr-nb -r 8000 -c 1 -C " + mode + " " + Quote(s.VideoCodec == null ? target : amr)))
+				return false;
+			return s.VideoCodec == null
+				|| Run("ffmpeg", Input(source, s) + "-i " + Quote(amr) + " -map 0:v -map 1:a " + Video(s) + "-c:a copy " + Quote(target));
 		}
 		finally
 		{

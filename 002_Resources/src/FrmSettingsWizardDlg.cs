@@ -47,6 +47,7 @@ public partial class FrmSettingsWizardDlg
 	internal Panel pnlMPEG1Settings;
 	private Button btnOK;
 	private Button btnCancel;
+	private static readonly Font HeaderFont = new Font(Control.DefaultFont.FontFamily, 12, FontStyle.Bold);
 	private readonly Dictionary<string, Panel> headerPanels = new Dictionary<string, Panel>();
 	private readonly Dictionary<string, Panel> settingsPanels = new Dictionary<string, Panel>();
 
@@ -209,12 +210,10 @@ public partial class FrmSettingsWizardDlg
 		return new GroupBox { Height = 2 };
 	}
 
-	private Panel Header(string format, Panel panel)
+	private Panel Header(string format)
 	{
-		panel.Text = format;
-		panel.Dock = DockStyle.Fill;
-		panel.BackColor = SystemColors.Window;
-		panel.Paint += (sender, e) => e.Graphics.DrawString(format, new Font(Font.FontFamily, 12, FontStyle.Bold), SystemBrushes.WindowText, 8, 8);
+		Panel panel = new Panel { Dock = DockStyle.Fill, BackColor = SystemColors.Window };
+		panel.Paint += (sender, e) => e.Graphics.DrawString(format, HeaderFont, SystemBrushes.WindowText, 8, 8);
 		headerPanels.Add(format, panel);
 		return panel;
 	}
@@ -250,7 +249,7 @@ public partial class FrmSettingsWizardDlg
 	}
 
 	/// <summary>Places each row's controls in three columns: caption, value, unit. A line fills the rest of its row.</summary>
-	private static int Rows(Control parent, int top, params Control[][] rows)
+	private static void Rows(Control parent, int top, params Control[][] rows)
 	{
 		int[] columns = { 10, 160, 320 };
 		foreach (Control[] row in rows)
@@ -271,7 +270,6 @@ public partial class FrmSettingsWizardDlg
 			}
 			top += 25;
 		}
-		return top;
 	}
 
 	private static Control[] Row(params Control[] cells)
@@ -290,18 +288,18 @@ public partial class FrmSettingsWizardDlg
 		tbpnlSettingInfo.RowStyles.Add(new RowStyle(SizeType.Percent, 100));
 		tbpnlSettingInfo.ColumnStyles.Add(new ColumnStyle(SizeType.Percent, 100));
 
-		pnlTopHdr_Ogg = Header("OGG", new Panel());
-		pnlTopHdr_MpegVcd = Header("VCD NTSC", new Panel());
-		pnlTopHdr_Mp3 = Header("MP3", new Panel());
-		pnlTopHdr_M4a = Header("M4A", new Panel());
-		pnlTopHdr_Wav = Header("WAV", new Panel());
-		pnlTopHdr_Mpeg1Custom = Header("MPEG-1", new Panel());
-		pnlTopHdr_AVI = Header("AVI", new Panel());
-		pnlTopHdr_Amr = Header("AMR", new Panel());
-		pnlTopHdrWMF = Header("WMF", new Panel());
-		pnlTopHdr_3gp = Header("3GPP", new Panel());
-		pnlTopHdr_Mpeg4Ipod = Header("MPEG-4 iPod", new Panel());
-		pnlTopHdr_Mov = Header("MOV", new Panel());
+		pnlTopHdr_Ogg = Header("OGG");
+		pnlTopHdr_MpegVcd = Header("VCD NTSC");
+		pnlTopHdr_Mp3 = Header("MP3");
+		pnlTopHdr_M4a = Header("M4A");
+		pnlTopHdr_Wav = Header("WAV");
+		pnlTopHdr_Mpeg1Custom = Header("MPEG-1");
+		pnlTopHdr_AVI = Header("AVI");
+		pnlTopHdr_Amr = Header("AMR");
+		pnlTopHdrWMF = Header("WMF");
+		pnlTopHdr_3gp = Header("3GPP");
+		pnlTopHdr_Mpeg4Ipod = Header("MPEG-4 iPod");
+		pnlTopHdr_Mov = Header("MOV");
 
 		// 3GPP
 		pnl3GPPSettings = new Panel();

@@ -147,14 +147,14 @@ public partial class MainUI
 		HashSet<string> listed = new HashSet<string>(ListedPaths());
 		foreach (string file in files)
 		{
-			string path = Path.GetFullPath(file);
+			string path = Path.GetFullPath(file), folder = Path.GetDirectoryName(path);
 			if (!listed.Add(path))
 				continue;
 			ListViewItem item = lvwFiles.Items.Add(Path.GetFileName(path));
-			item.SubItems.Add(Path.GetDirectoryName(path));
+			item.SubItems.Add(folder);
 			item.Tag = path;
 			item.Checked = true;
-			ShowSourcePath(Path.GetDirectoryName(path));
+			ShowSourcePath(folder);
 		}
 	}
 
@@ -225,7 +225,7 @@ public partial class MainUI
 				BeginInvoke((MethodInvoker)(() => Say("Converting " + source)));
 				if (encoder.Encode(source, target, job))
 				{
-					lock (ConvertedFiles) ConvertedFiles.Add(target);
+					BeginInvoke((MethodInvoker)(() => ConvertedFiles.Add(target)));
 					converted++;
 				}
 				else
@@ -253,12 +253,13 @@ public partial class MainUI
 		}
 		string source = CheckedPaths()[0];
 		string name = Path.Combine(DestinationFolder, Path.GetFileNameWithoutExtension(source)), extension = Path.GetExtension(source);
+		string first = name + "_1" + extension, second = name + "_2" + extension;
 		Directory.CreateDirectory(DestinationFolder);
 		encoder.Reset();
-		if (encoder.Split(source, seconds, name + "_1" + extension, name + "_2" + extension))
+		if (encoder.Split(source, seconds, first, second))
 		{
-			ConvertedFiles.Add(name + "_1" + extension);
-			ConvertedFiles.Add(name + "_2" + extension);
+			ConvertedFiles.Add(first);
+			ConvertedFiles.Add(second);
 			Say("Split " + source + " at " + point + " seconds.");
 		}
 		else
