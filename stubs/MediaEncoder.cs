@@ -37,17 +37,17 @@ internal sealed class MediaEncoder
 	internal bool Encode(string source, string target, ConversionSettings s)
 	{
 		if (s.AudioCodec != "AMR-NB")
-			return Run("ffmpeg", Input(source, s) + Video(s) + Audio(s) + Quote(target));
+			return Run("ffmpeg", Input(source) + Video(s) + Audio(s) + Quote(target));
 		string wav = Path.Combine(Path.GetTempPath(), Guid.NewGuid() + ".wav"), amr = Path.ChangeExtension(wav, ".amr");
 		try
 		{
 			string mode = Array.IndexOf(ConversionSettings.AmrNbBitRates, s.AudioBitRate).ToString(CultureInfo.InvariantCulture);
-			if (!Run("ffmpeg", Input(source, s) + "-vn -ac 1 -ar 8000 " + Quote(wav)))
+			if (!Run("ffmpeg", Input(source) + "-vn -ac 1 -ar 8000 " + Quote(wav)))
 				return false;
 			if (!Run("sox", Quote(wav) + " -t amr-nb -r 8000 -c 1 -C " + mode + " " + Quote(s.VideoCodec == null ? target : amr)))
 				return false;
 			return s.VideoCodec == null
-				|| Run("ffmpeg", Input(source, s) + "-i " + Quote(amr) + " -map 0:v -map 1:a " + Video(s) + "-c:a copy " + Quote(target));
+				|| Run("ffmpeg", Input(source) + "-i " + Quote(amr) + " -map 0:v -map 1:a " + Video(s) + "-c:a copy " + Quote(target));
 		}
 		finally
 		{
@@ -64,10 +64,9 @@ internal sealed class MediaEncoder
 			&& Run("ffmpeg", "-y -nostdin -v error -ss " + at + " -i " + Quote(source) + " -map 0 -c copy " + Quote(second));
 	}
 
-	private static string Input(string source, ConversionSettings s)
+	private static string Input(string source)
 	{
-		return "-y -nostdin -v error " + (s.Start > 0 ? "-ss " + Number(s.Start) + " " : "") + "-i " + Quote(source) + " "
-			+ (s.Length > 0 ? "-t " + Number(s.Length) + " " : "");
+		return "-y -nostdin -v error -i " + Quote(source) + " ";
 	}
 
 	private static string Video(ConversionSettings s)

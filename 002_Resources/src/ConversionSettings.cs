@@ -23,8 +23,6 @@ internal sealed class ConversionSettings
 	public double FrameRate;        // 0: the source's
 	public string FrameSize;        // null: the source's
 	public string Effect;           // null: none
-	public double Start;            // seconds
-	public double Length;           // seconds; 0: to the end
 
 	private ConversionSettings(string format, string extension, string audioCodec, int audioBitRate, int frequency, int channels)
 	{

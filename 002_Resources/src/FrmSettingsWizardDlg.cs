@@ -504,6 +504,6 @@ public partial class FrmSettingsWizardDlg
 		ShowInTaskbar = false;
 		StartPosition = FormStartPosition.CenterParent;
 		Text = "Settings";
-		ResumeLayout(false);
+		ResumeLayout();
 	}
 }

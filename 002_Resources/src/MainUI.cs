@@ -15,7 +15,7 @@ public partial class MainUI
 	internal static readonly string[] Effects = { "grayscale", "flip horizontal", "flip vertical", "rotate 90" };
 
 	private MenuStrip mnuStripMain;
-	private ToolStripMenuItem mnuItemFile;
+	internal ToolStripMenuItem mnuItemFile;
 	internal ListView lvwFiles;
 
 	/// <summary>The format and values that the next conversion uses, as last confirmed in Settings.</summary>
@@ -54,6 +54,7 @@ public partial class MainUI
 		mnuSubItemExit = MenuItem("Exit", "Closes the program.");
 		mnuItemFile = new ToolStripMenuItem("&File", null, mnuSubItemOpenDestination, mnuSubItemCopyConverted, mnuSubItemSepratorACopyConverted,
 			mnuSubItemSaveSession, mnuSubItemLoadSession, mnuSubItemClearSession, mnuSubItemSepratorACloseSession, mnuSubItemExit);
+		mnuItemFile.DropDownClosed += mnuItemEdit_DropDownClosed;
 
 		mnuSubItemSelectAll = MenuItem("Select All", "Checks every listed file.");
 		mnuSubItemUnselectAll = MenuItem("Unselect All", "Unchecks every listed file.");

@@ -136,6 +136,11 @@ public class MainUITests
 			Assert.Equal(ui.mnuSubItemSplitFile.ToolTipText, session.Status);
 			ui.mnuItemTools.HideDropDown();
 			Assert.Equal(session.Folder, session.Status);
+			ui.mnuItemFile.ShowDropDown();
+			mouseEnter.Invoke(ui.mnuSubItemClearSession, new object[] { EventArgs.Empty });
+			Assert.Equal(ui.mnuSubItemClearSession.ToolTipText, session.Status);
+			ui.mnuItemFile.HideDropDown();
+			Assert.Equal(session.Folder, session.Status);
 		}
 	}
 

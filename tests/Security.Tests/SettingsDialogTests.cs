@@ -115,6 +115,15 @@ public class SettingsDialogTests
 
 			ConversionSettings next = session.Ui.OutputSettings;
 			Assert.Equal(new object[] { "MOV", "MP3", 25.0, 1 }, new object[] { next.Format, next.AudioCodec, next.FrameRate, next.Channels });
+
+			session.Ui.ApplySettings(DialogResult.OK, ConversionSettings.ForFormat("WMF"));
+			using (dialog = new FrmSettingsWizardDlg(session.Ui.OutputSettings))
+			{
+				dialog.Show(session.Ui);
+				Application.DoEvents();
+				Assert.Equal("WMF", dialog.lstFormats.SelectedItem);
+				Assert.Equal(0, dialog.lstFormats.TopIndex);
+			}
 		}
 	}
 }
