@@ -59,8 +59,8 @@ internal sealed class MediaEncoder
 	/// <summary>Copies source's streams before and after the point (seconds) into two files.</summary>
 	internal bool Split(string source, double point, string first, string second)
 	{
-		string at = point.ToString(CultureInfo.InvariantCulture);
-		return Run("ffmpeg", "-y -nostdin -v error -i " + Quote(source) + " -t " + at + " -map 0 -c copy " + Quote(first))
+		string at = Number(point);
+		return Run("ffmpeg", Input(source) + "-t " + at + " -map 0 -c copy " + Quote(first))
 			&& Run("ffmpeg", "-y -nostdin -v error -ss " + at + " -i " + Quote(source) + " -map 0 -c copy " + Quote(second));
 	}
 
