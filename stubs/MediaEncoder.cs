@@ -47,7 +47,7 @@ internal sealed class MediaEncoder
 			if (!Run("sox", Quote(wav) + " -t amr-nb -r 8000 -c 1 -C " + mode + " " + Quote(s.VideoCodec == null ? target : amr)))
 				return false;
 			return s.VideoCodec == null
-				|| Run("ffmpeg", Input(source) + "-i " + Quote(amr) + " -map 0:v -map 1:a " + Video(s) + "-c:a copy " + Quote(target));
+				|| Run("ffmpeg", Input(source) + "-i " + Quote(amr) + " -map 0:v? -map 1:a " + Video(s) + "-c:a copy " + Quote(target));
 		}
 		finally
 		{

@@ -1,7 +1,9 @@
 /* Stand-in for kernel32.dll's GetShortPathNameW, which these machines lack; Mono loads it for
    kernel32.dll through the dllmap in Security.exe.config. These file systems keep no short
    names, so the short path of an existing path is the path itself. Mono hands the path in as
-   UTF-16 and the buffer as 8-bit characters, and reads the last error from errno. */
+   UTF-16 and the buffer as 8-bit characters, and reads the last error from errno. Like the real
+   call it returns the path's length in UTF-16 units; the size it asks for when the buffer is too
+   small counts the 8-bit characters. */
 #include <errno.h>
 #include <stdint.h>
 #include <stdlib.h>
@@ -49,5 +51,5 @@ int GetShortPathNameW(const uint16_t *longPath, char *shortPath, int bufferSize)
     }
     memcpy(shortPath, path, length + 1);
     free(path);
-    return (int)length;
+    return (int)units;
 }

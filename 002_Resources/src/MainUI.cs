@@ -202,7 +202,8 @@ public partial class MainUI
 		}
 	}
 
-	/// <summary>Converts the checked files one after another, off the UI thread, into folder.</summary>
+	/// <summary>Converts the checked files one after another, off the UI thread, into folder. A name that a
+	/// source or an earlier file of the same run already has gets a number, so nothing is overwritten.</summary>
 	internal void Convert(ConversionSettings settings, string folder, string effect)
 	{
 		if (!tstripbtnRip.Enabled)
@@ -218,11 +219,15 @@ public partial class MainUI
 		tstripbtnRemove.Enabled = false;
 		encoder.Reset();
 		int converted = 0;
+		HashSet<string> taken = new HashSet<string>(sources);
 		Conversion = Task.Run(() =>
 		{
 			foreach (string source in sources)
 			{
-				string target = Path.Combine(folder, Path.GetFileNameWithoutExtension(source) + (effect == null ? "" : "_" + effect.Replace(" ", "")) + "." + job.Extension);
+				string name = Path.Combine(folder, Path.GetFileNameWithoutExtension(source) + (effect == null ? "" : "_" + effect.Replace(" ", "")));
+				string target = name + "." + job.Extension;
+				for (int number = 2; !taken.Add(target); number++)
+					target = name + "_" + number + "." + job.Extension;
 				BeginInvoke((MethodInvoker)(() => Say("Converting " + source)));
 				if (encoder.Encode(source, target, job))
 				{
@@ -246,6 +251,11 @@ public partial class MainUI
 
 	internal void SplitFile(string point)
 	{
+		if (!tstripbtnRip.Enabled)
+		{
+			Say("A conversion is running.");
+			return;
+		}
 		double seconds;
 		if (!double.TryParse(point, NumberStyles.Float, CultureInfo.CurrentCulture, out seconds) || seconds <= 0)
 		{
@@ -276,7 +286,11 @@ public partial class MainUI
 	{
 		List<string> files = ConvertedFiles.Where(File.Exists).ToList();
 		foreach (string file in files)
-			File.Copy(file, Path.Combine(folder, Path.GetFileName(file)), true);
+		{
+			string copy = Path.GetFullPath(Path.Combine(folder, Path.GetFileName(file)));
+			if (copy != file)
+				File.Copy(file, copy, true);
+		}
 		Say("Copied " + files.Count + " converted files into " + folder);
 	}
 

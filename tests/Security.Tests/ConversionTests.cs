@@ -18,26 +18,35 @@ public class ConversionTests
 		{
 			string clip = session.Clip(Guid.NewGuid().ToString("N") + ".mp4", 2);
 			FrmSettingsWizardDlg dialog = new FrmSettingsWizardDlg(session.Ui.OutputSettings);
-			dialog.lstFormats.SelectedItem = "3GPP";
+			void Rip(string format)
+			{
+				dialog.lstFormats.SelectedItem = format;
+				session.Ui.ApplySettings(DialogResult.OK, dialog.Settings);
+				session.Ui.tstripbtnRip.PerformClick();
+				session.WaitForConversion();
+			}
 			dialog.cboAudioCompressors_3GPP.SelectedItem = "AMR-NB";
 			dialog.cboVideoCompressors_3GPP.SelectedItem = "H.263";
-			session.Ui.ApplySettings(DialogResult.OK, dialog.Settings);
-			session.Ui.tstripbtnRip.PerformClick();
-			session.WaitForConversion();
+			Rip("3GPP");
 			Assert.Equal("codec_name=h263|width=176|height=144\ncodec_name=amr_nb|sample_rate=8000|channels=1", Session.Probe(Converted(clip, ".3gp")));
 
-			dialog.lstFormats.SelectedItem = "MP3";
-			session.Ui.ApplySettings(DialogResult.OK, dialog.Settings);
-			session.Ui.tstripbtnRip.PerformClick();
-			session.WaitForConversion();
+			Rip("MP3");
 			Assert.Equal("codec_name=mp3|sample_rate=44100|channels=2", Session.Probe(Converted(clip, ".mp3")));
 
-			dialog.lstFormats.SelectedItem = "AMR";
-			session.Ui.ApplySettings(DialogResult.OK, dialog.Settings);
-			session.Ui.tstripbtnRip.PerformClick();
-			session.WaitForConversion();
+			Rip("AMR");
 			Assert.Equal("codec_name=amr_nb|sample_rate=8000|channels=1", Session.Probe(Converted(clip, ".amr")));
 			Assert.Equal(3, session.Ui.ConvertedFiles.Count);
+
+			// The converted MP3 ripped again beside its source: neither overwrites the other, and the listed MP3 stays.
+			session.Ui.AddFiles(new[] { Converted(clip, ".mp3") });
+			Rip("MP3");
+			Assert.Equal("Converted 2 of 2 files into " + MainUI.DestinationFolder, session.Status);
+			Assert.True(File.Exists(Converted(clip, ".mp3")) && File.Exists(Converted(clip, "_2.mp3")) && File.Exists(Converted(clip, "_3.mp3")));
+
+			// Audio alone to 3GPP.
+			session.Ui.lvwFiles.Items[0].Checked = false;
+			Rip("3GPP");
+			Assert.Equal("codec_name=amr_nb|sample_rate=8000|channels=1", Session.Probe(Converted(clip, ".3gp")));
 			dialog.Dispose();
 		}
 	}
@@ -52,6 +61,8 @@ public class ConversionTests
 			session.Ui.tstripbtnRip.PerformClick();
 			Assert.True(session.Ui.tstripbtnStopConversion.Enabled);
 			Assert.False(session.Ui.tstripbtnRip.Enabled || session.Ui.tstripbtnRemove.Enabled || session.Ui.mnuSubItemRemove.Enabled);
+			session.Ui.SplitFile("1");
+			Assert.Equal("A conversion is running.", session.Status);
 			while (!File.Exists(Converted(clip, ".mov")) && !session.Ui.Conversion.IsCompleted)
 				Thread.Sleep(20);
 			session.Ui.tstripbtnStopConversion.PerformClick();
@@ -109,6 +120,8 @@ public class ConversionTests
 			Assert.Equal("codec_name=mpeg4|width=320|height=240\ncodec_name=aac|sample_rate=48000|channels=2", Session.Probe(exported));
 			session.Ui.CopyConverted(copies);
 			Assert.Equal(new[] { Path.Combine(copies, Path.GetFileName(exported)) }, Directory.GetFiles(copies));
+			session.Ui.CopyConverted(Path.Combine(stick, "VIDEO"));
+			Assert.Equal(new FileInfo(Path.Combine(copies, Path.GetFileName(exported))).Length, new FileInfo(exported).Length);
 		}
 	}
 

@@ -32,6 +32,11 @@ public class InteropTests
 			Assert.Equal(file, shortPath.ToString());
 			StringBuilder tooSmall = new StringBuilder(4);
 			Assert.Equal(file.Length + 1, ShortPathNative.GetShortPathName(file, tooSmall, tooSmall.Capacity));
+			string named = file + "-M\u00fasica";
+			File.Move(file, named);
+			file = named;
+			Assert.Equal(file.Length, ShortPathNative.GetShortPathName(file, shortPath, shortPath.Capacity));
+			Assert.Equal(file, shortPath.ToString());
 		}
 		finally
 		{
