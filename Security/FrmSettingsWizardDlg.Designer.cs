@@ -36,11 +36,11 @@ public partial class FrmSettingsWizardDlg : System.Windows.Forms.Form {
 		set { this._lblHeader_VCDNTSC = value; }
 	}
 	
-	internal virtual GroupBox GroupBox2 {
-		get { return this._GroupBox2; }
+	internal virtual GroupBox gbxAudioProperties {
+		get { return this._gbxAudioProperties; }
 		
 		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-		set { this._GroupBox2 = value; }
+		set { this._gbxAudioProperties = value; }
 	}
 	
 	internal virtual ComboBox cboAudioBitrate_MPEG1 {
@@ -57,11 +57,11 @@ public partial class FrmSettingsWizardDlg : System.Windows.Forms.Form {
 		set { this._lblDimensionHdr_Mpeg1Custom = value; }
 	}
 	
-	internal virtual Label Label3 {
-		get { return this._Label3; }
+	internal virtual Label lblBitRateUnitMpeg1 {
+		get { return this._lblBitRateUnitMpeg1; }
 		
 		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-		set { this._Label3 = value; }
+		set { this._lblBitRateUnitMpeg1 = value; }
 	}
 	
 	internal virtual TableLayoutPanel tbpnlSettingInfo {
@@ -437,10 +437,10 @@ public partial class FrmSettingsWizardDlg : System.Windows.Forms.Form {
 	private Label _lblVideoCompressor_VCDNTSC;
 	private Label _lblVideoHeader_VCDNTSC;
 	private Label _lblHeader_VCDNTSC;
-	private GroupBox _GroupBox2;
+	private GroupBox _gbxAudioProperties;
 	private ComboBox _cboAudioBitrate_MPEG1;
 	private Label _lblDimensionHdr_Mpeg1Custom;
-	private Label _Label3;
+	private Label _lblBitRateUnitMpeg1;
 	private TableLayoutPanel _tbpnlSettingInfo;
 	private GroupBox _gbxVideoProperties;
 	private Panel _pnlTopHdr_Ogg;

@@ -552,17 +552,17 @@ public partial class FrmSettingsWizardDlg : System.Windows.Forms.Form
 				_pnlTopHdr_Mov = value;
 			}
 		}
-		internal virtual System.Windows.Forms.GroupBox GroupBox4
+		internal virtual System.Windows.Forms.GroupBox gbxTopSeparator_MOV
 		{
 			[MethodImpl(MethodImplOptions.NoInlining)]
 			get
 			{
-				return _GroupBox4;
+				return _gbxTopSeparator_MOV;
 			}
 			[MethodImpl(MethodImplOptions.NoInlining | MethodImplOptions.Synchronized)]
 			set
 			{
-				_GroupBox4 = value;
+				_gbxTopSeparator_MOV = value;
 			}
 		}
 		internal virtual System.Windows.Forms.Label lblHeader_MOV
@@ -902,7 +902,7 @@ public partial class FrmSettingsWizardDlg : System.Windows.Forms.Form
 		private System.Windows.Forms.GroupBox _gbxTopSeparator_Mpeg4Ipod;
 		private System.Windows.Forms.Panel _pnlMOVSettings;
 		private System.Windows.Forms.Panel _pnlTopHdr_Mov;
-		private System.Windows.Forms.GroupBox _GroupBox4;
+		private System.Windows.Forms.GroupBox _gbxTopSeparator_MOV;
 		private System.Windows.Forms.Label _lblHeader_MOV;
 		private System.Windows.Forms.GroupBox _gbxCompressorSettings_MOV;
 		private System.Windows.Forms.Label _lblAQTBitRateUnit;

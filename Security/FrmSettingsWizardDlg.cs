@@ -145,12 +145,12 @@ public partial class FrmSettingsWizardDlg
 	private static void Refill(ComboBox bitRates, ComboBox frequencies, CodecValues values)
 	{
 		bitRates.Items.Clear();
-		bitRates.Items.AddRange(values.BitRates.Select(rate => (object)ConversionSettings.Kbps(rate)).ToArray());
+		bitRates.Items.AddRange(values.BitRates.Select(ConversionSettings.Kbps).ToArray());
 		bitRates.SelectedItem = ConversionSettings.Kbps(values.DefaultBitRate);
 		if (frequencies == null)
 			return;
 		frequencies.Items.Clear();
-		frequencies.Items.AddRange(values.Frequencies.Select(frequency => (object)frequency.ToString(CultureInfo.InvariantCulture)).ToArray());
+		frequencies.Items.AddRange(values.Frequencies.Select(frequency => frequency.ToString(CultureInfo.InvariantCulture)).ToArray());
 		frequencies.SelectedItem = values.DefaultFrequency.ToString(CultureInfo.InvariantCulture);
 	}
 
@@ -200,7 +200,7 @@ public partial class FrmSettingsWizardDlg
 	private static ComboBox Choices(IEnumerable<string> items)
 	{
 		ComboBox list = new ComboBox { DropDownStyle = ComboBoxStyle.DropDownList, Width = 150 };
-		list.Items.AddRange(items.Cast<object>().ToArray());
+		list.Items.AddRange(items.ToArray());
 		return list;
 	}
 
@@ -343,7 +343,7 @@ public partial class FrmSettingsWizardDlg
 		// MOV
 		pnlMOVSettings = new Panel();
 		lblHeader_MOV = Caption("QuickTime movie");
-		GroupBox4 = Line();
+		gbxTopSeparator_MOV = Line();
 		gbxCompressorSettings_MOV = new GroupBox { Text = "Compressor settings", Size = new Size(454, 320) };
 		lblAudio_MOV = Caption("Audio");
 		gbxAudioLine_MOV = Line();
@@ -369,7 +369,7 @@ public partial class FrmSettingsWizardDlg
 			Row(null, cboVideoCompressors_MOV),
 			Row(null, cboVideoBitRate_MOV, lblVQTBitRateUnit),
 			Row(lblFrameRates_MOV, cboFrameRates_MOV, lblVQTFrameRateUnit));
-		Place("MOV", pnlMOVSettings, lblHeader_MOV, GroupBox4, gbxCompressorSettings_MOV);
+		Place("MOV", pnlMOVSettings, lblHeader_MOV, gbxTopSeparator_MOV, gbxCompressorSettings_MOV);
 		cboAudioCompressors_MOV.SelectedIndex = 0;
 		cboVideoCompressors_MOV.SelectedIndex = 0;
 		cboFrameRates_MOV.SelectedItem = "29.97";
@@ -478,12 +478,12 @@ public partial class FrmSettingsWizardDlg
 		gbxVideoProperties = new GroupBox { Text = "Video properties", Size = new Size(454, 60) };
 		lblDimensionHdr_Mpeg1Custom = Caption("Video: " + mpeg1.VideoText);
 		Rows(gbxVideoProperties, 18, Row(lblDimensionHdr_Mpeg1Custom));
-		GroupBox2 = new GroupBox { Text = "Audio: " + mpeg1.AudioCodec, Size = new Size(454, 60) };
+		gbxAudioProperties = new GroupBox { Text = "Audio: " + mpeg1.AudioCodec, Size = new Size(454, 60) };
 		cboAudioBitrate_MPEG1 = Choices(AudioBitRatesMPEG1.Select(ConversionSettings.Kbps));
 		cboAudioBitrate_MPEG1.SelectedItem = ConversionSettings.Kbps(mpeg1.AudioBitRate);
-		Label3 = Caption("kbps");
-		Rows(GroupBox2, 18, Row(null, cboAudioBitrate_MPEG1, Label3));
-		Place("MPEG-1", pnlMPEG1Settings, null, null, null, Row(gbxVideoProperties), Row(), Row(), Row(GroupBox2));
+		lblBitRateUnitMpeg1 = Caption("kbps");
+		Rows(gbxAudioProperties, 18, Row(null, cboAudioBitrate_MPEG1, lblBitRateUnitMpeg1));
+		Place("MPEG-1", pnlMPEG1Settings, null, null, null, Row(gbxVideoProperties), Row(), Row(), Row(gbxAudioProperties));
 
 		lstFormats = new ListBox { Dock = DockStyle.Left, Width = 150, IntegralHeight = false };
 		lstFormats.Items.AddRange(ConversionSettings.Formats);

@@ -23,9 +23,9 @@ namespace Interop.Handles
         }
 
         [MethodImpl(MethodImplOptions.NoInlining)]
-        public void SetHandle(IntPtr o)
+        public void SetHandle(IntPtr value)
         {
-            handle = o;
+            handle = value;
         }
 
         [MethodImpl(MethodImplOptions.NoInlining)]
@@ -35,9 +35,9 @@ namespace Interop.Handles
         }
 
         [MethodImpl(MethodImplOptions.NoInlining)]
-        public void SetStateValue(DSMediaPlayerCore.PlayerState o)
+        public void SetStateValue(DSMediaPlayerCore.PlayerState value)
         {
-            stateValue = o;
+            stateValue = value;
         }
     }
 }
